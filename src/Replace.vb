@@ -1,0 +1,132 @@
+Imports System.IO
+
+Public Class Replace
+
+    Private F As New functions
+
+    Public replacedFile As String = 0
+
+    ''' <summary>
+    ''' Walks subfolders depth first, each before its own files; files directly in path are not
+    ''' listed by this call.
+    ''' </summary>
+    Public Function listFolders(ByVal path As String) As Boolean
+        Try
+
+            Dim dirs() As String = IO.Directory.GetDirectories(path)
+
+            Dim dir As String
+            For Each dir In dirs
+
+                listFolders(dir)
+
+                listFiles(dir)
+
+            Next
+
+        Catch e As Exception
+
+            Console.WriteLine("All the folders have been read")
+
+        End Try
+    End Function
+    Function listFiles(ByVal path As String) As Boolean
+
+        Dim fileExt = main.comboExtension.Text
+        Console.WriteLine(fileExt)
+
+        ' The combo text is used as the search pattern, such as *.txt; GetFiles does not recurse,
+        ' so listFolders does.
+        Dim dataFiles() As String = IO.Directory.GetFiles(path, fileExt)
+        Dim file As String
+        For Each file In dataFiles
+            replaceStrings(file)
+        Next
+    End Function
+    Function replaceStrings(ByVal path As String) As Boolean
+        Try
+
+            Dim sw As StreamWriter
+
+            Dim sr As StreamReader = File.OpenText(path)
+            Dim fileContent As String = sr.ReadToEnd()
+            sr.Close()
+
+            'For monitoring
+            Dim rowsWithValue = 0
+            Dim rows = 0
+            Dim replaced = 0
+
+            'For Progress Bar
+            progress.ProgressBar.Value = 0
+
+
+            For rows = 0 To main.StringTable.RowCount
+
+                Try
+                    If main.StringTable.Rows(rows).Cells(0).Value.ToString() <> "" Then
+                        rowsWithValue += 1
+                    End If
+                Catch
+                End Try
+
+            Next
+            ' Rows apply in order to the whole text, so later rows see earlier output: a to b,
+            ' then b to c, turns a into c. An empty search text makes Replace throw, so the first
+            ' empty row ends the pass.
+            For rows = 0 To main.StringTable.RowCount + 1
+
+                Try
+                    fileContent = fileContent.Replace(main.StringTable.Rows(rows).Cells(0).Value.ToString(), main.StringTable.Rows(rows).Cells(1).Value.ToString())
+
+                    replaced += 1
+
+                    ' If we processed all the rows send updated/latest monitoring data for refresh
+                    If rowsWithValue = replaced Then
+                        progress.Refresh()
+                        working.Refresh()
+                        monitorData(path, rowsWithValue, replaced)
+
+                    End If
+
+                Catch
+                    Exit For
+                End Try
+
+            Next
+
+            sw = IO.File.CreateText(path)
+            sw.Write(fileContent)
+            sw.Close()
+
+            replacedFile += 1
+
+            progress.lbFiles.Text = "Complete:  " & replacedFile & "  files"
+
+
+        Catch
+            MsgBox("This file cannot be open because it is an unsupported format", MsgBoxStyle.Exclamation, "Error")
+        End Try
+
+
+    End Function
+    Public Sub monitorData(ByVal path As String, ByVal rowsWithValue As Integer, ByVal replaced As Integer)
+
+        ' Progress Bar
+        progress.ProgressBar.Value = 100 * replaced / rowsWithValue
+
+        ' Lebel complete
+        progress.lbComplete.Text = Convert.ToInt32(100 * replaced / rowsWithValue) & " %"
+        progress.txtLog.AppendText(F.getShortName(path) & vbCrLf)
+        progress.txtLog.AppendText(path & vbCrLf)
+        progress.txtLog.AppendText("Replaced: " & replaced.ToString & vbCrLf & vbCrLf)
+
+
+        progress.lbName.Text = F.getShortName(path)
+        progress.lbPath.Text = path
+
+        progress.lbReplaced.Text = replaced.ToString & ""
+
+    End Sub
+
+End Class
