@@ -128,12 +128,12 @@ Public Class functions
 
     Public Function getShortName(ByVal path As String) As String
         Try
-            'Walk backwards until "\" is reached
+            'Walk backwards until "\" or "/" is reached
             Dim i As Integer
             Dim result As String = ""
-            ' No backslash returns the whole path, and a trailing backslash returns "".
+            ' No separator returns the whole path, and a trailing separator returns "".
             For i = Len(path) - 1 To 0 Step -1
-                If path.Substring(i, 1) = "\" Then Exit For
+                If path.Substring(i, 1) = "\" OrElse path.Substring(i, 1) = "/" Then Exit For
                 result = path.Substring(i, 1) & result
             Next
             Return result

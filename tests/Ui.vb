@@ -1,0 +1,47 @@
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+''' <summary>
+''' Runs a test's body on a thread of its own, as the program's UI thread: the forms' default
+''' instances are kept per thread, so each test starts from newly made forms.
+''' </summary>
+Friend Module Ui
+
+    Friend ReadOnly Property Forms As Global.DalreVo.My.MyProject.MyForms
+        Get
+            Return Global.DalreVo.My.MyProject.Forms
+        End Get
+    End Property
+
+    Friend Sub Run(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Dim thread As New Thread(Sub()
+                                     Try
+                                         body()
+                                     Catch ex As Exception
+                                         failure = ex
+                                     End Try
+                                 End Sub)
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.Start()
+        thread.Join()
+        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>The main window, shown as the program shows it at start.</summary>
+    Friend Function ShowMain() As Global.DalreVo.main
+        Forms.main.Show()
+        Return Forms.main
+    End Function
+
+    Friend Function NewFolder() As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "dalrevo-" & Guid.NewGuid().ToString("N"))).FullName
+    End Function
+
+    ''' <summary>Fills the strings table from its first row: pairs of target and new string.</summary>
+    Friend Sub SetRows(ByVal m As Global.DalreVo.main, ByVal ParamArray cells() As String)
+        For i As Integer = 0 To cells.Length - 1
+            m.StringTable.Rows(i \ 2).Cells(i Mod 2).Value = cells(i)
+        Next
+    End Sub
+End Module
