@@ -35,7 +35,7 @@ Friend Module Ui
     End Function
 
     Friend Function NewFolder() As String
-        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "dalrevo-" & Guid.NewGuid().ToString("N"))).FullName
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "dalrevo-tests", Guid.NewGuid().ToString("N"))).FullName
     End Function
 
     ''' <summary>Fills the strings table from its first row: pairs of target and new string.</summary>
