@@ -72,8 +72,8 @@ Public Class Replace
 
             Next
             ' Rows apply in order to the whole text, so later rows see earlier output: a to b,
-            ' then b to c, turns a into c. An empty search text makes Replace throw, so the first
-            ' empty row ends the pass.
+            ' then b to c, turns a into c. An empty search text makes Replace throw, so an empty
+            ' row is skipped and the pass goes on.
             For rows = 0 To main.StringTable.RowCount + 1
 
                 Try
@@ -90,7 +90,6 @@ Public Class Replace
                     End If
 
                 Catch
-                    Exit For
                 End Try
 
             Next

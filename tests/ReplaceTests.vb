@@ -29,12 +29,15 @@ Public Class ReplaceTests
                    Assert.Equal("100 %", progress.lbComplete.Text)
                    Assert.True(progress.cmdClose.Enabled)
 
-                   ' The first empty row ends the pass: the row after it is not applied.
+                   ' An empty row is skipped: the rows on either side of it both apply.
+                   progress.cmdClose.PerformClick()
+                   IO.File.WriteAllText(file, "a x")
                    m.StringTable.Rows(3).Cells(0).Value = "x"
                    m.StringTable.Rows(3).Cells(1).Value = "y"
                    m.chkBackup.Checked = False
                    m.cmdReplace.PerformClick()
-                   Assert.Equal("c x", IO.File.ReadAllText(file))
+                   Assert.Equal("c y", IO.File.ReadAllText(file))
+                   Assert.Contains(file, Ui.Forms.progress.txtLog.Text)
                End Sub)
     End Sub
 
