@@ -18,15 +18,21 @@ Public Class Replace
             Dim dir As String
             For Each dir In dirs
 
-                listFolders(dir)
+                ' A subfolder that cannot be read is skipped, and the folders beside it are still
+                ' walked.
+                Try
+                    listFolders(dir)
 
-                listFiles(dir)
+                    listFiles(dir)
+                Catch ex As Exception
+                    Console.WriteLine("This folder cannot be read: " & dir)
+                End Try
 
             Next
 
         Catch e As Exception
 
-            Console.WriteLine("All the folders have been read")
+            Console.WriteLine("This folder cannot be read: " & path)
 
         End Try
     End Function
@@ -48,8 +54,17 @@ Public Class Replace
 
             Dim sw As StreamWriter
 
-            Dim sr As StreamReader = File.OpenText(path)
+            ' A file that is not UTF-8 is read, and written back, in the system's legacy code page,
+            ' so its accented characters stay as they were.
+            Dim encoding As Text.Encoding = New Text.UTF8Encoding(False)
+            Try
+                Call New Text.UTF8Encoding(False, True).GetCharCount(File.ReadAllBytes(path))
+            Catch ex As Text.DecoderFallbackException
+                encoding = Text.Encoding.GetEncoding(Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage)
+            End Try
+            Dim sr As StreamReader = New StreamReader(path, encoding)
             Dim fileContent As String = sr.ReadToEnd()
+            encoding = sr.CurrentEncoding
             sr.Close()
 
             'For monitoring
@@ -72,12 +87,12 @@ Public Class Replace
 
             Next
             ' Rows apply in order to the whole text, so later rows see earlier output: a to b,
-            ' then b to c, turns a into c. An empty search text makes Replace throw, so an empty
-            ' row is skipped and the pass goes on.
+            ' then b to c, turns a into c. An empty new string deletes the target text. An empty
+            ' search text makes Replace throw, so an empty row is skipped and the pass goes on.
             For rows = 0 To main.StringTable.RowCount + 1
 
                 Try
-                    fileContent = fileContent.Replace(main.StringTable.Rows(rows).Cells(0).Value.ToString(), main.StringTable.Rows(rows).Cells(1).Value.ToString())
+                    fileContent = fileContent.Replace(main.StringTable.Rows(rows).Cells(0).Value.ToString(), Convert.ToString(main.StringTable.Rows(rows).Cells(1).Value))
 
                     replaced += 1
 
@@ -94,7 +109,7 @@ Public Class Replace
 
             Next
 
-            sw = IO.File.CreateText(path)
+            sw = New StreamWriter(path, False, encoding)
             sw.Write(fileContent)
             sw.Close()
 

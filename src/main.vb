@@ -55,6 +55,8 @@ Public Class main
     Private Sub radioFolder_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioFolder.CheckedChanged
 
         Me.enableFileInput()
+        ' Replace stays enabled only when the chosen mode already has its path from a browse.
+        cmdReplace.Enabled = If(radioFolder.Checked, txtDirPath.Text, txtFilePath.Text) <> ""
 
 
     End Sub
@@ -124,8 +126,13 @@ Public Class main
 
                 statusbar.Text = "Backup files..."
                 ' The backup name comes from safeFileName, which is set only by the browse dialog.
-                ' An existing backup of the same name is overwritten.
-                File.Copy(txtFilePath.Text, lbBackupPath.Text + "\Backup_" + safeFileName, True)
+                ' An existing backup of the same name is overwritten. A failed backup stops the run.
+                Try
+                    File.Copy(txtFilePath.Text, lbBackupPath.Text + "\Backup_" + safeFileName, True)
+                Catch ex As Exception
+                    backupFailed(ex)
+                    Exit Sub
+                End Try
 
 
             End If
@@ -140,15 +147,25 @@ Public Class main
 
                 statusbar.Text = "Backup files..."
 
-                ' Plain text comparison of the two paths.
-                If txtDirPath.Text = lbBackupPath.Text Then
+                ' Plain text comparison of the paths. The backup goes to the backup folder under the
+                ' target folder's name, so the target's own parent is refused too. A refused or
+                ' failed backup stops the run, so no file is changed without its backup.
+                If txtDirPath.Text = lbBackupPath.Text OrElse Path.GetDirectoryName(txtDirPath.Text) = lbBackupPath.Text Then
                     MsgBox("Destination folder and backup folder cannot be the same." + Chr(13) + "Please change the backup folder")
+                    working.Close()
+                    statusbar.Text = "Ready"
+                    Exit Sub
                 Else
-                    If F.backupFolder Then
+                    Try
+                        If F.backupFolder Then
 
 
-                        Console.WriteLine("Backup completed")
-                    End If
+                            Console.WriteLine("Backup completed")
+                        End If
+                    Catch ex As Exception
+                        backupFailed(ex)
+                        Exit Sub
+                    End Try
                 End If
 
             End If
@@ -175,6 +192,13 @@ Public Class main
         replacer.replacedFile = 0
     End Sub
 
+    ''' <summary>Says why the backup could not be made; the run then ends before any file is changed.</summary>
+    Private Sub backupFailed(ByVal ex As Exception)
+        MsgBox("The backup could not be made." + Chr(13) + ex.Message, MsgBoxStyle.Exclamation, "Error")
+        working.Close()
+        statusbar.Text = "Ready"
+    End Sub
+
     Private Sub txtFilePath_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFilePath.KeyPress
         ' Typed characters are discarded, so this path is normally filled by the browse dialog.
         e.Handled = True
@@ -190,18 +214,24 @@ Public Class main
         If openfolder.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             lbBackupPath.Text = openfolder.SelectedPath
-            If Not System.IO.Directory.Exists(My.Computer.FileSystem.SpecialDirectories.ProgramFiles + "\dalrevo") Then
+            ' A folder that cannot be saved, for want of rights under Program Files, is still used
+            ' until the program ends.
+            Try
+                If Not System.IO.Directory.Exists(My.Computer.FileSystem.SpecialDirectories.ProgramFiles + "\dalrevo") Then
 
-                System.IO.Directory.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.ProgramFiles + "\dalrevo")
+                    System.IO.Directory.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.ProgramFiles + "\dalrevo")
 
-            End If
+                End If
 
 
-            Dim file As System.IO.StreamWriter
-            ' CreateText overwrites, so only the last chosen backup folder is kept.
-            file = System.IO.File.CreateText(My.Computer.FileSystem.SpecialDirectories.ProgramFiles + "\dalrevo\backupPath.db")
-            file.Write(openfolder.SelectedPath)
-            file.Close()
+                Dim file As System.IO.StreamWriter
+                ' CreateText overwrites, so only the last chosen backup folder is kept.
+                file = System.IO.File.CreateText(My.Computer.FileSystem.SpecialDirectories.ProgramFiles + "\dalrevo\backupPath.db")
+                file.Write(openfolder.SelectedPath)
+                file.Close()
+            Catch ex As Exception
+                MsgBox("The backup folder could not be saved." + Chr(13) + ex.Message, MsgBoxStyle.Exclamation, "Error")
+            End Try
 
         End If
 

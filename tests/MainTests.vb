@@ -1,25 +1,53 @@
 Public Class MainTests
 
-    <Fact>
-    Public Sub StartShowsTwelveRowsAndTheSavedBackupFolder()
+    ''' <summary>Runs body on the UI thread with no saved backup folder, and puts the saved one back after.</summary>
+    Private Shared Sub RunWithoutSavedBackupFolder(ByVal body As Action(Of String))
         Ui.Run(Sub()
                    Dim db = Path.Combine(FileIO.SpecialDirectories.ProgramFiles, "dalrevo", "backupPath.db")
                    Dim before = If(File.Exists(db), File.ReadAllText(db), Nothing)
                    Try
                        File.Delete(db)
-                       Dim m = Ui.ShowMain()
-                       Assert.Equal(13, m.StringTable.RowCount) ' twelve rows and the new row
-                       Assert.Null(m.StringTable.Rows(11).Cells(0).Value)
-                       Assert.Equal(FileIO.SpecialDirectories.MyDocuments, m.lbBackupPath.Text)
-
-                       Directory.CreateDirectory(Path.GetDirectoryName(db))
-                       File.WriteAllText(db, "/tmp/saved-backups")
-                       Ui.Forms.main = Nothing
-                       Assert.Equal("/tmp/saved-backups", Ui.ShowMain().lbBackupPath.Text)
+                       body(db)
                    Finally
+                       If Directory.Exists(db) Then Directory.Delete(db)
                        If before Is Nothing Then File.Delete(db) Else File.WriteAllText(db, before)
                    End Try
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsTwelveRowsAndTheSavedBackupFolder()
+        RunWithoutSavedBackupFolder(Sub(db)
+                                        Dim m = Ui.ShowMain()
+                                        Assert.Equal(13, m.StringTable.RowCount) ' twelve rows and the new row
+                                        Assert.Null(m.StringTable.Rows(11).Cells(0).Value)
+                                        Assert.Equal(FileIO.SpecialDirectories.MyDocuments, m.lbBackupPath.Text)
+
+                                        Directory.CreateDirectory(Path.GetDirectoryName(db))
+                                        File.WriteAllText(db, "/tmp/saved-backups")
+                                        Ui.Forms.main = Nothing
+                                        Assert.Equal("/tmp/saved-backups", Ui.ShowMain().lbBackupPath.Text)
+                                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChangeSavesTheChosenBackupFolderOrSaysItCannot()
+        RunWithoutSavedBackupFolder(Sub(db)
+                                        Dim m = Ui.ShowMain()
+                                        m.lbBackupPath.Text = ""
+                                        Dim clickChange = Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.lbChangeBackupPath, {EventArgs.Empty})
+                                        Assert.Equal(1, Ui.AnsweringOK(clickChange))
+                                        Dim chosen = m.lbBackupPath.Text
+                                        Assert.NotEqual("", chosen)
+                                        Assert.Equal(chosen, File.ReadAllText(db))
+
+                                        ' A folder that cannot be saved is still shown and used, after a message.
+                                        File.Delete(db)
+                                        Directory.CreateDirectory(db)
+                                        m.lbBackupPath.Text = ""
+                                        Assert.Equal(2, Ui.AnsweringOK(clickChange))
+                                        Assert.Equal(chosen, m.lbBackupPath.Text)
+                                    End Sub)
     End Sub
 
     <Fact>
@@ -73,6 +101,9 @@ Public Class MainTests
     Public Sub FolderModeSwapsTheEnabledGroups()
         Ui.Run(Sub()
                    Dim m = Ui.ShowMain()
+                   ' A file was browsed, so Replace is on; the folder mode has no folder yet.
+                   m.txtFilePath.Text = "/tmp/page.txt"
+                   m.cmdReplace.Enabled = True
                    For Each folder In {True, False}
                        m.radioFolder.Checked = folder
                        m.radioFile.Checked = Not folder
@@ -81,6 +112,7 @@ Public Class MainTests
                        Next
                        Assert.Equal(Not folder, m.txtFilePath.Enabled)
                        Assert.Equal(Not folder, m.cmdBrowseFile.Enabled)
+                       Assert.Equal(Not folder, m.cmdReplace.Enabled)
                    Next
                End Sub)
     End Sub
