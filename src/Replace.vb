@@ -56,13 +56,14 @@ Public Class Replace
 
             ' A file that is not UTF-8 is read, and written back, in the system's legacy code page,
             ' so its accented characters stay as they were.
+            Dim bytes() As Byte = File.ReadAllBytes(path)
             Dim encoding As Text.Encoding = New Text.UTF8Encoding(False)
             Try
-                Call New Text.UTF8Encoding(False, True).GetCharCount(File.ReadAllBytes(path))
+                Call New Text.UTF8Encoding(False, True).GetCharCount(bytes)
             Catch ex As Text.DecoderFallbackException
                 encoding = Text.Encoding.GetEncoding(Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage)
             End Try
-            Dim sr As StreamReader = New StreamReader(path, encoding)
+            Dim sr As StreamReader = New StreamReader(New MemoryStream(bytes), encoding)
             Dim fileContent As String = sr.ReadToEnd()
             encoding = sr.CurrentEncoding
             sr.Close()
