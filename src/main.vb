@@ -91,14 +91,14 @@ Public Class main
         End If
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddRow.Click
+    Private Sub cmdAddRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddRow.Click
 
         StringTable.Rows.Add()
 
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClear.Click
+    Private Sub cmdClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClear.Click
 
         ' Rows are cleared and then rebuilt by creatRows, the same as at load.
         StringTable.Rows.Clear()
@@ -113,7 +113,7 @@ Public Class main
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReplace.Click
+    Private Sub cmdReplace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReplace.Click
 
         working.Show()
         ' Each run starts with an empty log, so a log saved afterwards covers one run only.
@@ -311,7 +311,7 @@ Public Class main
         System.Diagnostics.Process.Start(str)
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles moreFreewareLB.LinkClicked
+    Private Sub moreFreewareLB_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles moreFreewareLB.LinkClicked
         Dim str As String = "http://freeware.example"
         System.Diagnostics.Process.Start(str)
     End Sub

@@ -17,7 +17,7 @@ Public Class progress
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         ' main's log is rebuilt as a header plus this log before log is filled from it, so both
         ' end up with the header.
         main.txtLog.Text = "DalreVo    " & Date.Now & vbCrLf
