@@ -35,7 +35,7 @@ Partial Class main
         Me.WindowToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.LogToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.QuitTutorialToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.QuickTutorialToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.GoToWebsiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
         Me.CheckForUpdatesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -54,7 +54,7 @@ Partial Class main
         Me.PreferencesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.WindowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.StringTable = New System.Windows.Forms.DataGridView
-        Me.blank = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.TargetStrings = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.NewStrings = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
         Me.statusbar = New System.Windows.Forms.ToolStripStatusLabel
@@ -183,16 +183,16 @@ Partial Class main
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.QuitTutorialToolStripMenuItem, Me.GoToWebsiteToolStripMenuItem, Me.ToolStripSeparator4, Me.CheckForUpdatesToolStripMenuItem, Me.ToolStripSeparator6, Me.AboutToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.QuickTutorialToolStripMenuItem, Me.GoToWebsiteToolStripMenuItem, Me.ToolStripSeparator4, Me.CheckForUpdatesToolStripMenuItem, Me.ToolStripSeparator6, Me.AboutToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(40, 20)
         Me.HelpToolStripMenuItem.Text = "Help"
         '
-        'QuitTutorialToolStripMenuItem
+        'QuickTutorialToolStripMenuItem
         '
-        Me.QuitTutorialToolStripMenuItem.Name = "QuitTutorialToolStripMenuItem"
-        Me.QuitTutorialToolStripMenuItem.Size = New System.Drawing.Size(163, 22)
-        Me.QuitTutorialToolStripMenuItem.Text = "Quick tutorial"
+        Me.QuickTutorialToolStripMenuItem.Name = "QuickTutorialToolStripMenuItem"
+        Me.QuickTutorialToolStripMenuItem.Size = New System.Drawing.Size(163, 22)
+        Me.QuickTutorialToolStripMenuItem.Text = "Quick tutorial"
         '
         'GoToWebsiteToolStripMenuItem
         '
@@ -300,7 +300,7 @@ Partial Class main
         Me.StringTable.AllowUserToResizeColumns = False
         Me.StringTable.AllowUserToResizeRows = False
         Me.StringTable.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.StringTable.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.blank, Me.NewStrings})
+        Me.StringTable.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.TargetStrings, Me.NewStrings})
         Me.StringTable.Location = New System.Drawing.Point(10, 64)
         Me.StringTable.Name = "StringTable"
         Me.StringTable.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
@@ -308,15 +308,15 @@ Partial Class main
         Me.StringTable.Size = New System.Drawing.Size(896, 292)
         Me.StringTable.TabIndex = 0
         '
-        'blank
+        'TargetStrings
         '
-        Me.blank.FillWeight = 500.0!
-        Me.blank.Frozen = True
-        Me.blank.HeaderText = "Target Strings"
-        Me.blank.Name = "blank"
-        Me.blank.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.blank.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        Me.blank.Width = 420
+        Me.TargetStrings.FillWeight = 500.0!
+        Me.TargetStrings.Frozen = True
+        Me.TargetStrings.HeaderText = "Target Strings"
+        Me.TargetStrings.Name = "TargetStrings"
+        Me.TargetStrings.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.TargetStrings.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.TargetStrings.Width = 420
         '
         'NewStrings
         '
@@ -795,7 +795,7 @@ Partial Class main
     Friend WithEvents cmdClear As System.Windows.Forms.Button
     Friend WithEvents cmdAddRow As System.Windows.Forms.Button
     Friend WithEvents cmdQuit As System.Windows.Forms.Button
-    Friend WithEvents blank As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TargetStrings As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents NewStrings As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents WindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripOpen As System.Windows.Forms.ToolStripButton
@@ -836,7 +836,7 @@ Partial Class main
     Friend WithEvents txtDirPath As System.Windows.Forms.TextBox
     Friend WithEvents txtFilePath As System.Windows.Forms.TextBox
     Friend WithEvents TabControl As System.Windows.Forms.TabControl
-    Friend WithEvents QuitTutorialToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuickTutorialToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GoToWebsiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -300,7 +300,7 @@ Public Class main
 
     End Sub
 
-    Private Sub QuitTutorialToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitTutorialToolStripMenuItem.Click
+    Private Sub QuickTutorialToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuickTutorialToolStripMenuItem.Click
 
         tutorial.Show()
 

@@ -144,7 +144,7 @@ Public Class MainTests
     Public Sub QuickTutorialAndTheHelpButtonOpenTheTutorial()
         Ui.Run(Sub()
                    Dim m = Ui.ShowMain()
-                   m.QuitTutorialToolStripMenuItem.PerformClick()
+                   m.QuickTutorialToolStripMenuItem.PerformClick()
                    Assert.True(Ui.Forms.tutorial.Visible)
                    Ui.Forms.tutorial.cmdClose.PerformClick()
                    m.HelpToolStripButton.PerformClick()
