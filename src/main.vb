@@ -290,8 +290,7 @@ Public Class main
     End Sub
 
     Private Sub GoToWebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoToWebsiteToolStripMenuItem.Click
-        Dim str As String = "http://freeware.example"
-        System.Diagnostics.Process.Start(str)
+        System.Diagnostics.Process.Start("http://freeware.example")
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
@@ -307,25 +306,21 @@ Public Class main
     End Sub
 
     Private Sub moreFreewareLB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim str As String = "http://freeware.example"
-        System.Diagnostics.Process.Start(str)
+        System.Diagnostics.Process.Start("http://freeware.example")
     End Sub
 
     Private Sub moreFreewareLB_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles moreFreewareLB.LinkClicked
-        Dim str As String = "http://freeware.example"
-        System.Diagnostics.Process.Start(str)
+        System.Diagnostics.Process.Start("http://freeware.example")
     End Sub
 
     Private Sub freeGamesLB_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles freeGamesLB.LinkClicked
 
-        Dim str As String = "http://games.example"
-        System.Diagnostics.Process.Start(str)
+        System.Diagnostics.Process.Start("http://games.example")
     End Sub
 
     Private Sub CheckForUpdatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
 
-        Dim str As String = "http://freeware.example/p/dalrevo.html"
-        System.Diagnostics.Process.Start(str)
+        System.Diagnostics.Process.Start("http://freeware.example/p/dalrevo.html")
 
     End Sub
 
