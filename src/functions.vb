@@ -155,13 +155,13 @@ Public Class functions
     End Function
 
     Public Function saveLog(ByVal logText As String) As Boolean
-        Dim x As New SaveFileDialog
-        x.Title = "Save Log"
-        x.Filter = "Text File |*.txt"
-        If x.ShowDialog() = DialogResult.OK Then
+        Dim savefile As New SaveFileDialog
+        savefile.Title = "Save Log"
+        savefile.Filter = "Text File |*.txt"
+        If savefile.ShowDialog() = DialogResult.OK Then
             Dim objWriter As System.IO.StreamWriter
             ' CreateText overwrites an existing file. Cancelling the dialog writes nothing.
-            objWriter = System.IO.File.CreateText(x.FileName)
+            objWriter = System.IO.File.CreateText(savefile.FileName)
             objWriter.Write(logText)
             objWriter.Close()
         End If
