@@ -4,7 +4,7 @@ Public Class Replace
 
     Private F As New functions
 
-    Public replacedFile As String = 0
+    Public replacedFile As Integer = 0
 
     ''' <summary>
     ''' Walks subfolders depth first, each before its own files; files directly in path are not
